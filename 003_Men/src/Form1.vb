@@ -18,9 +18,9 @@ Public Class Form1
     End Sub
 
     Private Sub ToolStripButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton1.Click
-        ColorDialog1.ShowDialog()
-        ' Cancel leaves the dialog's previous Color, so the label stays unchanged.
-        Label1.ForeColor = ColorDialog1.Color
+        If ColorDialog1.ShowDialog = DialogResult.OK Then
+            Label1.ForeColor = ColorDialog1.Color
+        End If
 
     End Sub
 End Class
