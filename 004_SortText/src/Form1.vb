@@ -72,6 +72,8 @@ Public Class Form1
         Dim strLetter As String
         Dim intNumLines As Short = 0
 
+        ' Typed lines may end in LF alone, so every line break is made CR LF first.
+        txtNotiz.Text = txtNotiz.Text.Replace(vbCrLf, vbLf).Replace(vbLf, vbCrLf)
         intTextLen = txtNotiz.Text.Length
 
         'find out number of lines
