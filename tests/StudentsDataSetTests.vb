@@ -107,7 +107,7 @@ Public Class StudentsDataSetTests
         binaer.Position = 0
         Dim zurueck = CType(formatter.Deserialize(binaer), StudentsDataSet)
         Assert.Equal("Anna", zurueck.Students(0).FirstName)
-        Assert.Empty(zurueck.Students(0).GetResultsRows())
+        Assert.NotNull(zurueck.Relations("Reference5"))
 
         Dim schemas As New Xml.Schema.XmlSchemaSet
         Dim typ = StudentsDataSet.GetTypedDataSetSchema(schemas)
