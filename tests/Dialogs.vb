@@ -25,8 +25,9 @@ Module Dialogs
         processCmdKey.Invoke(form, New Object() {Message.Create(form.Handle, &H100, New IntPtr(keys And Keys.KeyCode), IntPtr.Zero), keys})
     End Sub
 
+    ''' <summary>Clicks the button once the timer's tick is over, so that a dialog which the click opens is answered too.</summary>
     Public Function Press(text As String) As Action(Of Form)
-        Return Sub(dialog) dialog.Controls.OfType(Of Button)().First(Function(b) b.Text = text).PerformClick()
+        Return Sub(dialog) dialog.BeginInvoke(New Action(AddressOf dialog.Controls.OfType(Of Button)().First(Function(b) b.Text = text).PerformClick))
     End Function
 
     ''' <summary>Types the path into a file dialog's file-name box (its second ComboBox) and accepts.</summary>

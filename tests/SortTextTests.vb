@@ -24,10 +24,12 @@ Public Class SortTextTests
     End Sub
 
     <Fact>
-    Public Sub Oeffnen_ShowsTheErrorWhenTheFileCannotBeRead()
-        Using form As New SortText.Form1
+    Public Sub Oeffnen_ShowsTheErrorWhenTheFileCannotBeReadAndNoneOnCancel()
+        Dim path = TempFile("gesperrt.txt")
+        Using form As New SortText.Form1, lock As New FileStream(path, FileMode.Create, FileAccess.Write, FileShare.None)
             form.Show()
-            Dim shown = Answer(Sub() form.OpenToolStripMenuItem.PerformClick(), Press("Cancel"), Press("OK"))
+            Assert.Single(Answer(Sub() form.OpenToolStripMenuItem.PerformClick(), Press("Cancel"), Press("OK")))
+            Dim shown = Answer(Sub() form.OpenToolStripMenuItem.PerformClick(), Choose(path, "Open"), Press("OK"))
             Assert.Equal("MessageBoxForm", shown.Last().GetType().Name)
             Assert.True(form.OpenToolStripMenuItem.Enabled)
             Assert.False(form.CloseToolStripMenuItem.Enabled)
@@ -54,8 +56,25 @@ Public Class SortTextTests
             form.Show()
             form.txtNotiz.Text = "b" & vbCrLf & "a"
             Answer(Sub() form.SaveAsToolStripMenuItem.PerformClick(), Choose(path, "Save"))
+            form.txtNotiz.Text = "c"
+            Answer(Sub() form.SaveAsToolStripMenuItem.PerformClick(), Press("Cancel"))
         End Using
         Assert.Equal("b" & vbCrLf & "a" & vbCrLf, File.ReadAllText(path))
+    End Sub
+
+    <Fact>
+    Public Sub SpeichernUnter_ShowsTheErrorWhenTheFileIsLockedAndClosesIt()
+        Dim path = TempFile("gesperrt.txt")
+        Using form As New SortText.Form1
+            form.Show()
+            form.txtNotiz.Text = "a"
+            Using lock As New FileStream(path, FileMode.Create, FileAccess.Write, FileShare.None)
+                Dim shown = Answer(Sub() form.SaveAsToolStripMenuItem.PerformClick(), Choose(path, "Save"), Press("OK"), Press("OK"))
+                Assert.Equal("MessageBoxForm", shown.Last().GetType().Name)
+            End Using
+            Answer(Sub() form.SaveAsToolStripMenuItem.PerformClick(), Choose(path, "Save"), Press("OK"))
+        End Using
+        Assert.Equal("a" & vbCrLf, File.ReadAllText(path))
     End Sub
 
     <Fact>
@@ -80,6 +99,17 @@ Public Class SortTextTests
             form.txtNotiz.Text = text
             form.SortTextToolStripMenuItem.PerformClick()
             Assert.Equal(sorted.Replace("|", vbCrLf), form.txtNotiz.Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub TextSortieren_SortsTextLongerThan32767Characters()
+        Dim lines = {"d", "b", "a", "c"}.Select(Function(letter) New String(letter(0), 8200)).ToArray()
+        Using form As New SortText.Form1
+            form.Show()
+            form.txtNotiz.Text = String.Join(vbCrLf, lines)
+            form.SortTextToolStripMenuItem.PerformClick()
+            Assert.Equal(String.Join(vbCrLf, lines.OrderBy(Function(l) l, StringComparer.Ordinal)) & vbCrLf, form.txtNotiz.Text)
         End Using
     End Sub
 End Class

@@ -12,8 +12,10 @@ Public Class Form1
     Private Sub OpenToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenToolStripButton.Click
         OpenFileDialog1.Filter = "Bitmaps (*.bmp)| *.bmp"
         If OpenFileDialog1.ShowDialog = DialogResult.OK Then
-            ' Image.FromFile keeps the file locked until this image is disposed.
+            ' Image.FromFile keeps the file locked until this image is disposed, so the one shown before is disposed.
+            Dim previous = PictureBox1.Image
             PictureBox1.Image = Image.FromFile(OpenFileDialog1.FileName)
+            If previous IsNot Nothing Then previous.Dispose()
         End If
     End Sub
 

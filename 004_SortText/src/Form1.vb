@@ -8,7 +8,7 @@ Public Class Form1
 
 
         OpenFileDialog1.Filter = "Textdateien (*.TXT)|*.TXT"
-        OpenFileDialog1.ShowDialog()
+        If OpenFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
 
         If OpenFileDialog1.FileName <> "" Then
             Try
@@ -47,13 +47,21 @@ Public Class Form1
 
 
         SaveFileDialog1.Filter = "Textdateien (*.txt)|*.txt"
-        SaveFileDialog1.ShowDialog()
+        If SaveFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
 
         If SaveFileDialog1.FileName <> "" Then
-            FileOpen(1, SaveFileDialog1.FileName, OpenMode.Output)
-            ' PrintLine adds its own line break after the text.
-            PrintLine(1, txtNotiz.Text)
-            FileClose(1)
+            Try
+                FileOpen(1, SaveFileDialog1.FileName, OpenMode.Output)
+                Try
+                    ' PrintLine adds its own line break after the text.
+                    PrintLine(1, txtNotiz.Text)
+                Finally
+                    ' After a write error FileClose still frees file number 1, but throws once more.
+                    FileClose(1)
+                End Try
+            Catch
+                MsgBox("Fehler beim Speichern der Datei.")
+            End Try
         End If
 
     End Sub
@@ -67,10 +75,10 @@ Public Class Form1
     End Sub
 
     Private Sub SortTextToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SortTextToolStripMenuItem.Click
-        Dim intTextLen As Short
-        Dim i As Short
+        Dim intTextLen As Integer
+        Dim i As Integer
         Dim strLetter As String
-        Dim intNumLines As Short = 0
+        Dim intNumLines As Integer = 0
 
         ' Typed lines may end in LF alone, so every line break is made CR LF first.
         txtNotiz.Text = txtNotiz.Text.Replace(vbCrLf, vbLf).Replace(vbLf, vbCrLf)
@@ -90,7 +98,7 @@ Public Class Form1
         ' Lines are stored from index 1, as ShellSort expects, so slot 0 stays unused.
         ReDim strArray(intNumLines + 1)
 
-        Dim j As Short
+        Dim j As Integer
         Dim strLine As String
         Dim lineNo As String
         lineNo = 1
@@ -120,7 +128,7 @@ Public Class Form1
 
         ShellSort(strArray, intNumLines)
 
-        Dim k As Short
+        Dim k As Integer
 
         txtNotiz.Text = ""
         lineNo = 1

@@ -4,10 +4,10 @@ Module Module1
     ''' <summary>
     ''' Sorts sort(1) to sort(numOfElements) in place, and index 0 is never read.
     ''' </summary>
-    Public Sub ShellSort(ByRef sort() As String, ByVal numOfElements As Short)
-        Dim gap As Short
-        Dim i As Short
-        Dim j As Short
+    Public Sub ShellSort(ByRef sort() As String, ByVal numOfElements As Integer)
+        Dim gap As Integer
+        Dim i As Integer
+        Dim j As Integer
 
         ' The gap halves each pass, e.g. 5 elements give gaps 2 then 1.
         gap = numOfElements \ 2
