@@ -18,7 +18,7 @@ Public Class Form1
                     ReadString = LineInput(1)
                     ' LineInput drops the line break, so CR LF is put back to keep one line per
                     ' row in the text box.
-                    Line = Line & ReadString & Chr(13) & Chr(10)
+                    Line = Line & ReadString & vbCrLf
                 End While
 
                 lblNotiz.Text = OpenFileDialog1.FileName
@@ -100,7 +100,7 @@ Public Class Form1
 
         Dim j As Integer
         Dim strLine As String
-        Dim lineNo As String
+        Dim lineNo As Integer
         lineNo = 1
         strLine = ""
 
@@ -108,7 +108,7 @@ Public Class Form1
         For j = 0 To intTextLen - 1 Step 1
             strLetter = txtNotiz.Text.Substring(j, 1)
             If strLetter = vbCr Then
-                lineNo = (lineNo + 1)
+                lineNo = lineNo + 1
                 j = j + 1
                 strLine = ""
             Else
